@@ -24,11 +24,12 @@ Public Class OptionsTests
             Assert.Equal("shot", f.txtFName.Text)
             Assert.True(f.radYes.Checked)
             f.radClip.Checked = True
-            f.radNo.Checked = True
             f.btnSave.PerformClick()
-            f.setCurrentSetting()
+        End Using
+        ' Clipboard is already checked in a new dialog, so only setCurrentSetting disables the fields.
+        Using f As New frmOptions()
+            f.Show()
             Assert.False(f.panSfile.Enabled)
-            Assert.True(f.radNo.Checked)
         End Using
     End Sub
 

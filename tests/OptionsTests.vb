@@ -49,7 +49,7 @@ Public Class OptionsTests
         Using f As New frmOptions()
             f.Show()
             Dim key As New KeyPressEventArgs("a"c)
-            GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.txtPath, {key})
+            Raise(f.txtPath, "OnKeyPress", key)
             Assert.True(key.Handled)
         End Using
     End Sub

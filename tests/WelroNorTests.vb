@@ -1,24 +1,6 @@
 ''' <summary>
 ''' WelroNor's home and its three tools, driven through their own controls as the program joins them.
 ''' </summary>
-Friend Module Ui
-    Friend ReadOnly RecordingsFolder As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "WelroNors", "ScreenRecordings")
-
-    ''' <summary>Runs the message loop until the condition holds or the time is up.</summary>
-    Friend Sub Pump(ByVal condition As Func(Of Boolean), ByVal milliseconds As Integer)
-        Dim watch = Stopwatch.StartNew()
-        Do Until condition() OrElse watch.ElapsedMilliseconds > milliseconds
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
-    End Sub
-
-    ''' <summary>Clicks a control that has no PerformClick, such as a picture box.</summary>
-    Friend Sub ClickOn(ByVal target As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
-    End Sub
-End Module
-
 Public Class HomeTests
 
     <Fact>
@@ -89,7 +71,7 @@ Public Class CameraTests
             Pump(Function() camera.PictureBox1.BackgroundImage IsNot Nothing, 3000)
             Assert.NotNull(camera.PictureBox1.BackgroundImage)
             camera.cmdSnap.PerformClick()
-            ClickOn(camera.snapOne)
+            Raise(camera.snapOne, "OnClick", EventArgs.Empty)
             Assert.False(camera.Timer1.Enabled)
             Assert.Same(camera.snapOne.BackgroundImage, camera.PictureBox1.BackgroundImage)
             Assert.True(camera.cmdSave.Enabled)
@@ -97,7 +79,7 @@ Public Class CameraTests
             Assert.True(camera.Timer1.Enabled)
             Assert.False(camera.cmdSave.Enabled)
 
-            ClickOn(camera.snapOne)
+            Raise(camera.snapOne, "OnClick", EventArgs.Empty)
             camera.cmdOneDelete.PerformClick()
             Assert.True(camera.Timer1.Enabled)
             Assert.False(camera.cmdSave.Enabled)

@@ -101,13 +101,19 @@ Public Class KiwiCamerar
             If dlgSave.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 ' cmdSave is enabled only after a snapshot is opened, and that stops Timer1, so
                 ' this saves the opened snapshot rather than a live frame.
-                PictureBox1.BackgroundImage.Save(dlgSave.FileName, System.Drawing.Imaging.ImageFormat.Png)
+                PictureBox1.BackgroundImage.Save(dlgSave.FileName, SaveFormat(dlgSave.FilterIndex))
             End If
 
         Catch ex As Exception
-
+            MsgBox("The image was not saved: " & ex.Message, MsgBoxStyle.Exclamation)
         End Try
+        dlgSave.Dispose()
     End Sub
+
+    ' The image format of each Filter entry, in order: FilterIndex is one-based, so 2 gives Bitmap.
+    Private Function SaveFormat(ByVal filterIndex As Integer) As ImageFormat
+        Return {ImageFormat.Jpeg, ImageFormat.Bmp, ImageFormat.Gif, ImageFormat.Png}(filterIndex - 1)
+    End Function
 
     'Open Snap
     Private Sub snapOne_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles snapOne.Click
@@ -248,12 +254,13 @@ Public Class KiwiCamerar
             If dlgSave.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 ' This button is visible only while slot one holds an image, because it is hidden
                 ' again on delete.
-                snapOne.BackgroundImage.Save(dlgSave.FileName, System.Drawing.Imaging.ImageFormat.Png)
+                snapOne.BackgroundImage.Save(dlgSave.FileName, SaveFormat(dlgSave.FilterIndex))
             End If
 
         Catch ex As Exception
-
+            MsgBox("The image was not saved: " & ex.Message, MsgBoxStyle.Exclamation)
         End Try
+        dlgSave.Dispose()
     End Sub
 
     Private Sub cmdTwoSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdTwoSave.Click
@@ -265,12 +272,13 @@ Public Class KiwiCamerar
             dlgSave.FilterIndex = 2
 
             If dlgSave.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                snapTwo.BackgroundImage.Save(dlgSave.FileName, System.Drawing.Imaging.ImageFormat.Png)
+                snapTwo.BackgroundImage.Save(dlgSave.FileName, SaveFormat(dlgSave.FilterIndex))
             End If
 
         Catch ex As Exception
-
+            MsgBox("The image was not saved: " & ex.Message, MsgBoxStyle.Exclamation)
         End Try
+        dlgSave.Dispose()
     End Sub
     Private Sub cmdThreeSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdThreeSave.Click
         Dim dlgSave As New SaveFileDialog
@@ -281,12 +289,13 @@ Public Class KiwiCamerar
             dlgSave.FilterIndex = 2
 
             If dlgSave.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                snapThree.BackgroundImage.Save(dlgSave.FileName, System.Drawing.Imaging.ImageFormat.Png)
+                snapThree.BackgroundImage.Save(dlgSave.FileName, SaveFormat(dlgSave.FilterIndex))
             End If
 
         Catch ex As Exception
-
+            MsgBox("The image was not saved: " & ex.Message, MsgBoxStyle.Exclamation)
         End Try
+        dlgSave.Dispose()
     End Sub
 
     Private Sub cmdFourSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFourSave.Click
@@ -298,12 +307,13 @@ Public Class KiwiCamerar
             dlgSave.FilterIndex = 2
 
             If dlgSave.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                snapFour.BackgroundImage.Save(dlgSave.FileName, System.Drawing.Imaging.ImageFormat.Png)
+                snapFour.BackgroundImage.Save(dlgSave.FileName, SaveFormat(dlgSave.FilterIndex))
             End If
 
         Catch ex As Exception
-
+            MsgBox("The image was not saved: " & ex.Message, MsgBoxStyle.Exclamation)
         End Try
+        dlgSave.Dispose()
     End Sub
     Private Sub cmdFiveSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFiveSave.Click
         Dim dlgSave As New SaveFileDialog
@@ -314,12 +324,13 @@ Public Class KiwiCamerar
             dlgSave.FilterIndex = 2
 
             If dlgSave.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                SnapFive.BackgroundImage.Save(dlgSave.FileName, System.Drawing.Imaging.ImageFormat.Png)
+                SnapFive.BackgroundImage.Save(dlgSave.FileName, SaveFormat(dlgSave.FilterIndex))
             End If
 
         Catch ex As Exception
-
+            MsgBox("The image was not saved: " & ex.Message, MsgBoxStyle.Exclamation)
         End Try
+        dlgSave.Dispose()
     End Sub
 
     Private Sub cmdSixSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSixSave.Click
@@ -331,17 +342,19 @@ Public Class KiwiCamerar
             dlgSave.FilterIndex = 2
 
             If dlgSave.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                SnapSix.BackgroundImage.Save(dlgSave.FileName, System.Drawing.Imaging.ImageFormat.Png)
+                SnapSix.BackgroundImage.Save(dlgSave.FileName, SaveFormat(dlgSave.FilterIndex))
             End If
 
         Catch ex As Exception
-
+            MsgBox("The image was not saved: " & ex.Message, MsgBoxStyle.Exclamation)
         End Try
+        dlgSave.Dispose()
     End Sub
     Private Sub cmdReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdReset.Click
         ' This resumes the live feed, and the next tick replaces the opened snapshot in
         ' PictureBox1.
         Timer1.Start()
         cmdSave.Enabled = False
+        cmdSave.BackColor = Color.DarkGray
     End Sub
 End Class

@@ -16,11 +16,12 @@ Public Class Screen
                     Case 2 : saveFormat = ImageFormat.Bmp
                     Case 3 : saveFormat = ImageFormat.Gif
                 End Select
-                ' Before any capture BackgroundImage is Nothing, and the resulting exception ends
-                ' in the empty Catch.
+                ' Before any capture BackgroundImage is Nothing, and the Catch reports the
+                ' resulting exception.
                 picCapture.BackgroundImage.Save(save.FileName, saveFormat)
             End If
-        Catch ex As Exception : End Try
+        Catch ex As Exception : MsgBox("The image was not saved: " & ex.Message, MsgBoxStyle.Exclamation) : End Try
+        save.Dispose()
 
     End Sub
 
@@ -41,11 +42,12 @@ Public Class Screen
             0, _
             r.Size, _
             CopyPixelOperation.SourceCopy)
+        G.Dispose()
 
+        If picCapture.BackgroundImage IsNot Nothing Then picCapture.BackgroundImage.Dispose()
         picCapture.BackgroundImage = Image
-        ' Opacity is clamped to 1.0, so this leaves the form fully opaque rather than at the
-        ' designer's 0.8.
-        Me.Opacity = 100
+        ' Back to the designer's 0.8, so the next region shows through the form.
+        Me.Opacity = 0.8
 
     End Sub
 

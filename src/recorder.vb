@@ -48,9 +48,9 @@ Public Class recorder
         ' (785x352) brings it into view.
         Me.Size = Me.MaximumSize
         Try
-            ' This path must match the one MakeVideo wrote, so the name box must not change
-            ' between Stop and Watch.
-            AxWindowsMediaPlayer1.URL = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\WelroNors\ScreenRecordings\" & TextBox1.Text & ".wmv"
+            ' savefold is the file MakeVideo wrote, so an edit to the name box after Stop does not
+            ' change what plays.
+            AxWindowsMediaPlayer1.URL = savefold
         Catch ex As Exception
         End Try
 
@@ -101,7 +101,8 @@ Public Class recorder
         Next
 
         objFil = encoder.File
-        objFil.LocalFileName = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\WelroNors\ScreenRecordings\" & TextBox1.Text & ".wmv"
+        savefold = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\WelroNors\ScreenRecordings\" & TextBox1.Text & ".wmv"
+        objFil.LocalFileName = savefold
 
         ' This trims 2 pixels from each edge, so a 1920x1080 screen records at 1916x1076.
         objVidSrc.CroppingBottomMargin = 2
@@ -114,6 +115,8 @@ Public Class recorder
     End Sub
 
     Private Sub cmdHome_Click(sender As System.Object, e As System.EventArgs) Handles cmdHome.Click
+        ' Stop is enabled only while a recording runs.
+        If cmdStop.Enabled Then encoder.Stop()
         WelroNor.Show()
         Me.Close()
     End Sub

@@ -101,6 +101,27 @@ Public Class CameraTests
             Assert.Null(camera.snapTwo.BackgroundImage)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub SaveImageWritesTheChosenTypeAndTellsOfAFailedSave()
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N"))
+        Try
+            Using camera As New KiwiCamerar()
+                camera.Show()
+                camera.cmdSnap.PerformClick()
+                Raise(camera.snapOne, "OnClick", EventArgs.Empty)
+                Assert.Equal(1, Answer({file}, AddressOf camera.cmdSave.PerformClick))
+                Using saved = Image.FromFile(file & ".bmp")
+                    Assert.Equal(Imaging.ImageFormat.Bmp, saved.RawFormat)
+                End Using
+
+                ' Nothing, not even root, can write a file into /proc.
+                Assert.Equal(2, Answer({"/proc/KiwiCam", Nothing}, AddressOf camera.cmdSave.PerformClick))
+            End Using
+        Finally
+            IO.File.Delete(file & ".bmp")
+        End Try
+    End Sub
 End Class
 
 Public Class RecorderTests
@@ -128,6 +149,11 @@ Public Class RecorderTests
                 rec.cmdWatch.PerformClick()
                 Assert.Equal(rec.MaximumSize, rec.Size)
                 Assert.Equal(file, rec.AxWindowsMediaPlayer1.URL.Replace("\", "/"))
+
+                rec.cmdStart.PerformClick()
+                rec.cmdHome.PerformClick()
+                IO.File.Open(file, IO.FileMode.Open, IO.FileAccess.ReadWrite, IO.FileShare.None).Dispose()
+                Application.OpenForms.OfType(Of WelroNor)().Single().Close()
             End Using
         Finally
             IO.File.Delete(file)

@@ -11,27 +11,27 @@ Module Logic
     Private Const WS_EX_TRANSPARENT As Long = 32
 
 
-    Declare Function GetSystemMetrics Lib "user32" (ByVal nIndex As Long) As Long
-    Declare Function GetDesktopWindow Lib "user32" () As Long
-    Declare Function GetDC Lib "user32" (ByVal hwnd As Long) As Long
+    Declare Function GetSystemMetrics Lib "user32" (ByVal nIndex As Integer) As Integer
+    Declare Function GetDesktopWindow Lib "user32" () As IntPtr
+    Declare Function GetDC Lib "user32" (ByVal hwnd As IntPtr) As IntPtr
 
-    Declare Function CreateCompatibleDC Lib "gdi32" (ByVal hdc As Long) As Long
-    Declare Function CreateCompatibleBitmap Lib "gdi32" (ByVal hdc As Long, ByVal nWidth As Long, ByVal nHeight As Long) As Long
-    Declare Function SelectObject Lib "gdi32" (ByVal hdc As Long, ByVal hObject As Long) As Long
-    Declare Function BitBlt Lib "gdi32" (ByVal hDestDC As Long, ByVal x As Long, ByVal y As Long, ByVal nWidth As Long, ByVal nHeight As Long, ByVal hSrcDC As Long, ByVal xSrc As Long, ByVal ySrc As Long, ByVal dwRop As Long) As Long
-    Declare Function ReleaseDC Lib "user32" (ByVal hwnd As Long, ByVal hdc As Long) As Long
-    Declare Function DeleteDC Lib "gdi32" (ByVal hdc As Long) As Long
+    Declare Function CreateCompatibleDC Lib "gdi32" (ByVal hdc As IntPtr) As IntPtr
+    Declare Function CreateCompatibleBitmap Lib "gdi32" (ByVal hdc As IntPtr, ByVal nWidth As Integer, ByVal nHeight As Integer) As IntPtr
+    Declare Function SelectObject Lib "gdi32" (ByVal hdc As IntPtr, ByVal hObject As IntPtr) As IntPtr
+    Declare Function BitBlt Lib "gdi32" (ByVal hDestDC As IntPtr, ByVal x As Integer, ByVal y As Integer, ByVal nWidth As Integer, ByVal nHeight As Integer, ByVal hSrcDC As IntPtr, ByVal xSrc As Integer, ByVal ySrc As Integer, ByVal dwRop As Integer) As Integer
+    Declare Function ReleaseDC Lib "user32" (ByVal hwnd As IntPtr, ByVal hdc As IntPtr) As Integer
+    Declare Function DeleteDC Lib "gdi32" (ByVal hdc As IntPtr) As Integer
 
-    Declare Function DeleteObject Lib "gdi32" (ByVal hObject As Long) As Long
-    Declare Function GetCursor Lib "user32" () As Long
-    Declare Function CopyIcon Lib "user32" (ByVal hIcon As Long) As Long
-    Declare Function DrawIcon Lib "user32" (ByVal hdc As Long, ByVal x As Long, ByVal y As Long, ByVal hIcon As Long) As Long
-    Declare Function DestroyIcon Lib "user32" (ByVal hIcon As Long) As Long
+    Declare Function DeleteObject Lib "gdi32" (ByVal hObject As IntPtr) As Integer
+    Declare Function GetCursor Lib "user32" () As IntPtr
+    Declare Function CopyIcon Lib "user32" (ByVal hIcon As IntPtr) As IntPtr
+    Declare Function DrawIcon Lib "user32" (ByVal hdc As IntPtr, ByVal x As Integer, ByVal y As Integer, ByVal hIcon As IntPtr) As Integer
+    Declare Function DestroyIcon Lib "user32" (ByVal hIcon As IntPtr) As Integer
     Public Structure POINTAPI
         Dim x As UInt32
         Dim y As UInt32
     End Structure
-    Declare Function GetCursorPos Lib "user32" (ByRef lpPoint As POINTAPI) As Long
+    Declare Function GetCursorPos Lib "user32" (ByRef lpPoint As POINTAPI) As Integer
 
     Public Structure RECT
         Dim Left As UInt32
@@ -82,7 +82,7 @@ Module Logic
         SelectObject(hCaptureDC, hCaptureBitmap)
 
         ' Copy the Portion of the Screen we want  in our memory bitmap
-        BitBlt(hCaptureDC, 0, 0, nWidth, nHeight, hDesktopDC, nXDest, nYDest, &H660046)
+        BitBlt(hCaptureDC, 0, 0, nWidth, nHeight, hDesktopDC, nXDest, nYDest, SRCCOPY)
 
         ' A screen copy does not contain the pointer, so it is drawn onto the bitmap afterwards.
         If bCursor Then
@@ -107,12 +107,13 @@ Module Logic
         DeleteDC(hCaptureDC)
 
         'Next, save the image to a file
-        Dim img As System.Drawing.Image = Bitmap.FromHbitmap(New IntPtr(hCaptureBitmap))
+        Using img As System.Drawing.Image = Bitmap.FromHbitmap(New IntPtr(hCaptureBitmap))
 
-        ' The handle is deleted only after FromHbitmap has used it.
-        DeleteObject(hCaptureBitmap)
+            ' The handle is deleted only after FromHbitmap has used it.
+            DeleteObject(hCaptureBitmap)
 
-        img.Save(filename, System.Drawing.Imaging.ImageFormat.Jpeg)
+            img.Save(filename, System.Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
 
     End Sub
 

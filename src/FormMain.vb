@@ -1,6 +1,6 @@
 Public Class FormMain
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         ' ToFileTime ticks give each capture a different name, so earlier files are not
         ' overwritten.
         Dim filename As String = "Capture_" & Now.ToFileTime() & ".jpg"

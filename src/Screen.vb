@@ -51,7 +51,7 @@ Public Class Screen
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdHome.Click
+    Private Sub cmdHome_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdHome.Click
         Application.Restart()
     End Sub
 
@@ -63,7 +63,7 @@ Public Class Screen
         picCapture.BackgroundImageLayout = ImageLayout.Zoom
     End Sub
 
-    Private Sub chkTile_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkStretch.CheckedChanged
+    Private Sub chkStretch_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkStretch.CheckedChanged
         picCapture.BackgroundImageLayout = ImageLayout.Stretch
     End Sub
 
@@ -71,7 +71,7 @@ Public Class Screen
         System.Diagnostics.Process.Start("Iexplore", "http://vendor-site.example")
     End Sub
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdReset.Click
+    Private Sub cmdReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdReset.Click
         WelroNor.Show()
         Me.Close()
         WelroNor.cmdScreen.PerformClick()

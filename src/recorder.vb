@@ -5,7 +5,7 @@ Public Class recorder
     ''' selects the profile by name. chkQuality switches between the two names.
     ''' </summary>
     Private quality = "Windows Media Video 8 for Local Area Network (384 Kbps)"
-    Private savefold
+    Private recordingPath
 
     Private Sub recorder_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' Watch and Stop start disabled, so Stop cannot run before MakeVideo has created an
@@ -48,9 +48,9 @@ Public Class recorder
         ' (785x352) brings it into view.
         Me.Size = Me.MaximumSize
         Try
-            ' savefold is the file MakeVideo wrote, so an edit to the name box after Stop does not
-            ' change what plays.
-            AxWindowsMediaPlayer1.URL = savefold
+            ' recordingPath is the file MakeVideo wrote, so an edit to the name box after Stop does
+            ' not change what plays.
+            AxWindowsMediaPlayer1.URL = recordingPath
         Catch ex As Exception
         End Try
 
@@ -101,8 +101,8 @@ Public Class recorder
         Next
 
         objFil = encoder.File
-        savefold = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\WelroNors\ScreenRecordings\" & TextBox1.Text & ".wmv"
-        objFil.LocalFileName = savefold
+        recordingPath = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\WelroNors\ScreenRecordings\" & TextBox1.Text & ".wmv"
+        objFil.LocalFileName = recordingPath
 
         ' This trims 2 pixels from each edge, so a 1920x1080 screen records at 1916x1076.
         objVidSrc.CroppingBottomMargin = 2

@@ -63,18 +63,18 @@ Module Logic
         Dim nHeight As Long = nYEnd - nYDest + 1
 
         ' Scren Capture
-        Dim hDesktopWnd As Long
+        Dim hDesktopWnd As IntPtr
         hDesktopWnd = GetDesktopWindow()
 
-        Dim hDesktopDC As Long ' get te hDC of the desktop window
+        Dim hDesktopDC As IntPtr ' get te hDC of the desktop window
 
         hDesktopDC = GetDC(hDesktopWnd)
 
-        Dim hCaptureDC As Long ' create a memory DC compatible with the desktop DC
+        Dim hCaptureDC As IntPtr ' create a memory DC compatible with the desktop DC
 
         hCaptureDC = CreateCompatibleDC(hDesktopDC)
 
-        Dim hCaptureBitmap As Long ' Create a memory Bitmap compatible with the desktop DC
+        Dim hCaptureBitmap As IntPtr ' Create a memory Bitmap compatible with the desktop DC
 
         hCaptureBitmap = CreateCompatibleBitmap(hDesktopDC, nWidth, nHeight)
 
@@ -87,10 +87,10 @@ Module Logic
         ' A screen copy does not contain the pointer, so it is drawn onto the bitmap afterwards.
         If bCursor Then
             'Include cursor on the screenshot
-            Dim hc As Long = GetCursor()
+            Dim hc As IntPtr = GetCursor()
             ' Drawing a copy keeps ownership with us, so DestroyIcon below never frees the shared
             ' cursor.
-            Dim hc2 As Long = CopyIcon(hc)
+            Dim hc2 As IntPtr = CopyIcon(hc)
             Dim p As POINTAPI
             GetCursorPos(p)
             ' The cursor position is in screen coordinates; subtracting the capture origin maps it
@@ -107,7 +107,7 @@ Module Logic
         DeleteDC(hCaptureDC)
 
         'Next, save the image to a file
-        Using img As System.Drawing.Image = Bitmap.FromHbitmap(New IntPtr(hCaptureBitmap))
+        Using img As System.Drawing.Image = Bitmap.FromHbitmap(hCaptureBitmap)
 
             ' The handle is deleted only after FromHbitmap has used it.
             DeleteObject(hCaptureBitmap)
